@@ -125,13 +125,13 @@ Public Class frmMain
 
             ' Cubic fit for tension steel only. As2=0 hides the compression labels below.
             omega1 = 8.3708 * (mi ^ 3) - 2.6563 * (mi ^ 2) + 1.3936 * mi - 0.0104
-            As1 = (omega1 * b * d * fcd / fyd) + (Nsd / fyd)
+            As1 = (omega1 * b * d * fcd / fyd) + (Nsd * 10 / fyd)
             omega2 = 0
             As2 = 0
 
         Else
             omega1 = mi
-            As1 = (omega1 * b * d * fcd / fyd) + (Nsd / fyd)
+            As1 = (omega1 * b * d * fcd / fyd) + (Nsd * 10 / fyd)
             omega2 = 0
             As2 = 0
 

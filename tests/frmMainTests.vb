@@ -13,6 +13,20 @@ Public Class frmMainTests
         Return f.Controls.Find(name, True)(0)
     End Function
 
+    ' Fills the inputs that differ from the defaults, picks the combo items by index and presses «Υπολογισμός».
+    Private Shared Function Computed(Optional ByVal msd As String = "200", Optional ByVal nsd As String = "0",
+                                     Optional ByVal fyk As Integer = 1, Optional ByVal fck As Integer = 3,
+                                     Optional ByVal diam As Integer = 2) As frmMain
+        Dim f As frmMain = Shown()
+        Find(f, "txtMsd").Text = msd
+        Find(f, "txtNsd").Text = nsd
+        DirectCast(Find(f, "cmbfyk"), ComboBox).SelectedIndex = fyk
+        DirectCast(Find(f, "cmbfck"), ComboBox).SelectedIndex = fck
+        DirectCast(Find(f, "cmbdiam"), ComboBox).SelectedIndex = diam
+        DirectCast(Find(f, "Button2"), Button).PerformClick()
+        Return f
+    End Function
+
     <Fact>
     Public Sub StartShowsTheDefaultsAndNoResults()
         Using f As frmMain = Shown()
@@ -28,6 +42,63 @@ Public Class frmMainTests
         Dim f As frmMain = Shown()
         DirectCast(Find(f, "Button1"), Button).PerformClick()
         Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub ComputeWithTheDefaultsShowsTensionSteelOnly()
+        Using f As frmMain = Computed()
+            Assert.Equal("μ = 0.13223", Find(f, "lblm").Text)
+            Assert.Equal("ω1 = 0.1468", Find(f, "lblomega1").Text)
+            Assert.EndsWith("As1 = 11.61 cm2", Find(f, "lblas1").Text)
+            Assert.Equal("6Φ16 = (12.06 cm2)", Find(f, "lblas1req").Text)
+            Assert.False(Find(f, "lblas2").Visible)
+            Assert.False(Find(f, "lblas2req").Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TensileAxialLoadAddsToAs1()
+        Using f As frmMain = Computed(nsd:="100")
+            Assert.Equal("μ = 0.1157", Find(f, "lblm").Text)
+            Assert.EndsWith("As1 = 13.01 cm2", Find(f, "lblas1").Text)
+            Assert.Equal("7Φ16 = (14.07 cm2)", Find(f, "lblas1req").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MuFromPoint33NeedsCompressionSteel()
+        Using f As frmMain = Computed(msd:="600")
+            Assert.Equal("μ = 0.39669", Find(f, "lblm").Text)
+            Assert.EndsWith("As1 = 41.85 cm2", Find(f, "lblas1").Text)
+            Assert.EndsWith("As2 = 5.88 cm2", Find(f, "lblas2").Text)
+            Assert.True(Find(f, "lblas2").Visible)
+            Assert.Equal("3Φ16 = (6.03 cm2)", Find(f, "lblas2req").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GradesAndBarComeFromTheComboBoxes()
+        Using f As frmMain = Computed(msd:="600", fyk:=2, fck:=0, diam:=5)
+            Assert.Equal("μ = 0.7438", Find(f, "lblm").Text)
+            Assert.Equal("8Φ22 = (30.4 cm2)", Find(f, "lblas1req").Text)
+            Assert.Equal("5Φ22 = (19 cm2)", Find(f, "lblas2req").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub As1IsClampedToAs1Max()
+        Using f As frmMain = Computed(msd:="600", fyk:=0)
+            Assert.EndsWith("As1 = 55 cm2", Find(f, "lblas1").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EmptyMomentGivesAs1Min()
+        Using f As frmMain = Computed(msd:="", fyk:=2, fck:=0, diam:=5)
+            Assert.Equal("μ = 0", Find(f, "lblm").Text)
+            Assert.EndsWith("As1 = 3 cm2", Find(f, "lblas1").Text)
+            Assert.Equal("1Φ22 = (3.8 cm2)", Find(f, "lblas1req").Text)
+        End Using
     End Sub
 
 End Class
