@@ -66,7 +66,7 @@ Public Class frmMain
             '=================================================S220=================================================================                        
             Case 220
                 ' ep/d picks the band, and the first matching Case wins at shared limits. Above
-                ' 0.225 no band matches, so omega1 and omega2 keep their previous values.
+                ' 0.225 no band matches, and the mi >= 0.33 branch below stops there.
                 Select Case (ep / d)
                     Case 0 To 0.075
                         omega1 = 1.0513 * mi + 0.0977
@@ -118,6 +118,7 @@ Public Class frmMain
         ' From mi 0.33 upward, compression steel As2 is also used.
         If mi >= 0.33 Then
 
+            If ep / d > 0.225 Then GroupBox1.Visible = False : MsgBox("Για μ ≥ 0.33 οι τιμές ω1, ω2 δίνονται έως d2/d = 0.225.") : Exit Sub
             As1 = (omega1 * b * d * fcd / fyd) + (Nsd * 10 / fyd)
             As2 = omega2 * b * d * fcd / fyd
 
@@ -145,7 +146,7 @@ Public Class frmMain
         asmax = Round(rmax * b * d, 2)
 
         If As1 < asmin Then As1 = asmin
-        If As1 > asmax Then As1 = asmax
+        If As1 > asmax Then GroupBox1.Visible = False : MsgBox("Ο απαιτούμενος οπλισμός As1 = " & Round(As1, 2) & " cm2 υπερβαίνει το As1,max = " & asmax & " cm2: η διατομή δεν επαρκεί.") : Exit Sub
 
         ' Int+1 adds a whole bar even when As1 is an exact multiple of darea.
         barno1 = Int(As1 / darea) + 1

@@ -27,6 +27,21 @@ Public Class frmMainTests
         Return f
     End Function
 
+    ' Presses «Υπολογισμός» and tells whether it showed a message box, which a timer closes.
+    Private Shared Function ShowsMessage(ByVal f As frmMain) As Boolean
+        Dim shown As Boolean = False
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each o As Form In Application.OpenForms
+                                       If o IsNot f Then shown = True : o.Close() : Exit For
+                                   Next
+                               End Sub
+            t.Start()
+            DirectCast(Find(f, "Button2"), Button).PerformClick()
+        End Using
+        Return shown
+    End Function
+
     <Fact>
     Public Sub StartShowsTheDefaultsAndNoResults()
         Using f As frmMain = Shown()
@@ -85,10 +100,21 @@ Public Class frmMainTests
         End Using
     End Sub
 
+    ' μ ≥ 0.33 with d2/d above the last band (h 20: 5/15), and As1 above As1,max (S220: 76.1 > 55),
+    ' each after a run that showed results.
     <Fact>
-    Public Sub As1IsClampedToAs1Max()
-        Using f As frmMain = Computed(msd:="600", fyk:=0)
-            Assert.EndsWith("As1 = 55 cm2", Find(f, "lblas1").Text)
+    Public Sub ComputeStopsWithAMessageWhereNoDesignIsFound()
+        Using f As frmMain = Computed()
+            Find(f, "txtMsd").Text = "40"
+            Find(f, "txtheight").Text = "20"
+            Assert.True(ShowsMessage(f))
+            Assert.False(Find(f, "GroupBox1").Visible)
+        End Using
+        Using f As frmMain = Computed()
+            Find(f, "txtMsd").Text = "600"
+            DirectCast(Find(f, "cmbfyk"), ComboBox).SelectedIndex = 0
+            Assert.True(ShowsMessage(f))
+            Assert.False(Find(f, "GroupBox1").Visible)
         End Using
     End Sub
 
