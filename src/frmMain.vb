@@ -1,7 +1,7 @@
 Imports System.Math
 Public Class frmMain
     Dim Msds, Msd, Nsd, b, h, ep, d, fck, fcd, fyk, fyd, fctm, diam, darea As Double
-    Dim mi, omega1, omega2, As1, As2, asreq1, asreq2, asmin, asmax, rmin, rmax, barno1, barno2 As Double
+    Dim mi, omega1, omega2, As1, As2, asmin, asmax, rmin, rmax, barno1, barno2 As Double
 
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
